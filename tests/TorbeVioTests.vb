@@ -13,8 +13,7 @@ Public Class TorbeVioTests
             Assert.Same(InContainer, components.Components(0))
             Assert.Null(Alone.Site)
             For Each Built In {InContainer, Alone}
-                Assert.Equal({"TabPage1", "TabPage2"}, Built.TabControl1.TabPages.Cast(Of TabPage).Select(Function(Page) Page.Name))
-                Assert.Same(Built.TabPage1, Built.TabControl1.TabPages(0))
+                Assert.Equal({Built.TabPage1, Built.TabPage2}, Built.TabControl1.TabPages.Cast(Of TabPage))
             Next
         End Using
     End Sub
